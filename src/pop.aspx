@@ -1,0 +1,2 @@
+<%@ Page Inherits="samm_componentes.pop" %>
+<form runat="server"></form>
